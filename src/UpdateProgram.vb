@@ -1,0 +1,38 @@
+Class UpdateProgram
+    Public Client As New System.Net.WebClient
+    Dim version As String
+    Public Shared URI, Downuri As String
+    Public Shared Sub Main()
+        Dim Path As String = My.Application.Info.DirectoryPath
+        URI = "https://updates.example/AntivirusRemoverVersion.txt"
+        Downuri = "https://updates.example/Antivirus%20Remover.exe"
+        Try
+            Dim Client As New System.Net.WebClient
+            Client.DownloadFile(URI, Path & "\AntivirusRemoverVersion.txt")
+
+            Dim setup As New IO.StreamReader(Path & "\AntivirusRemoverVersion.txt")
+            Dim newnumber As Integer = CInt(setup.ReadToEnd().Replace(".", "").Substring(0, 3))
+            setup.Close()
+            If newnumber > CInt(Application.ProductVersion.Replace(".", "")) Then
+                My.Computer.FileSystem.DeleteFile(Path & "\AntivirusRemoverVersion.txt")
+
+                If MsgBox("Antivirus Remover has a program update do you want to download?", MsgBoxStyle.YesNo, "Update") = MsgBoxResult.Yes Then
+
+                    ProgramUpdateProgress.ShowDialog()
+
+                Else
+                    Form1.Show()
+
+                End If
+            Else
+                My.Computer.FileSystem.DeleteFile(Path & "\AntivirusRemoverVersion.txt")
+                Form1.Show()
+
+            End If
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+
+End Class
