@@ -4,8 +4,9 @@ Class UpdateProgram
     Public Shared URI, Downuri As String
     Public Shared Sub Main()
         Dim Path As String = My.Application.Info.DirectoryPath
-        URI = "https://updates.example/AntivirusRemoverVersion.txt"
-        Downuri = "https://updates.example/Antivirus%20Remover.exe"
+        Dim Server As String = If(Environment.GetEnvironmentVariable("UPDATE_SERVER"), "https://updates.example/")
+        URI = Server & "AntivirusRemoverVersion.txt"
+        Downuri = Server & "Antivirus%20Remover.exe"
         Try
             Dim Client As New System.Net.WebClient
             Client.DownloadFile(URI, Path & "\AntivirusRemoverVersion.txt")
@@ -21,12 +22,12 @@ Class UpdateProgram
                     ProgramUpdateProgress.ShowDialog()
 
                 Else
-                    Form1.Show()
+                    Application.Run(Form1)
 
                 End If
             Else
                 My.Computer.FileSystem.DeleteFile(Path & "\AntivirusRemoverVersion.txt")
-                Form1.Show()
+                Application.Run(Form1)
 
             End If
         Catch ex As Exception
