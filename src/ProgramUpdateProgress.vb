@@ -14,9 +14,8 @@ Public Class ProgramUpdateProgress
 
     Private Sub BackgroundWorker1_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWork
 
+        Dim Path As String = My.Application.Info.DirectoryPath
         Try
-
-            Dim Path As String = My.Application.Info.DirectoryPath
 
             My.Computer.FileSystem.RenameFile(Path & "\Antivirus Remover.exe", _
                                       "Antivirus Remover_OLD.")
@@ -25,8 +24,8 @@ Public Class ProgramUpdateProgress
             Client11.DownloadFile(UpdateProgram.Downuri, Path & "\Antivirus Remover.exe")
 
         Catch ex As Exception
-            My.Forms.Form1.Show()
-            Me.Close()
+            If Not IO.File.Exists(Path & "\Antivirus Remover.exe") Then My.Computer.FileSystem.RenameFile(Path & "\Antivirus Remover_OLD.", "Antivirus Remover.exe")
+            Throw
         End Try
 
     End Sub
@@ -34,6 +33,11 @@ Public Class ProgramUpdateProgress
     Private Sub BackgroundWorker1_RunWorkerCompleted(ByVal sender As System.Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
 
         Me.Close()
+        If e.Error IsNot Nothing Then
+            MsgBox(e.Error.Message)
+            My.Forms.Form1.Show()
+            Return
+        End If
         MsgBox("Please restart Antivirus Remover to use the new version!" & vbNewLine & vbNewLine & "Thank you ", MsgBoxStyle.Exclamation)
         CloseForm.Show(Me)
 

@@ -20,6 +20,7 @@ Class UpdateProgram
                 If MsgBox("Antivirus Remover has a program update do you want to download?", MsgBoxStyle.YesNo, "Update") = MsgBoxResult.Yes Then
 
                     ProgramUpdateProgress.ShowDialog()
+                    If Form1.Visible Then Application.Run(Form1)
 
                 Else
                     Application.Run(Form1)

@@ -29,17 +29,15 @@ Public Class UpdateTests
     End Sub
 
     <Fact>
-    Public Sub FailedDownloadEndsWithTheRenamedProgram()
+    Public Sub FailedDownloadShowsTheErrorAndKeepsTheProgram()
         Using run As New ProgramRun("1.0.1")
             ProgramRun.Answer("Update", "Yes", "Return")
-            'The worker's catch closes the dialog from its own thread: the program ends, with or without the restart message first.
-            For tries As Integer = 1 To 20
-                If run.Program.WaitForExit(1000) Then Exit For
-                If ProgramRun.Tool("xdotool", "search --onlyvisible --name ""^OK$""") <> "" Then ProgramRun.Answer("Antivirus Remover", "OK", "Return")
-            Next
-            Assert.True(run.Program.HasExited)
-            Assert.True(File.Exists(run.FileIn("Antivirus Remover_OLD.")))
-            Assert.False(File.Exists(run.FileIn("Antivirus Remover.exe")))
+            Assert.Contains("(404)", ProgramRun.MessageText("Antivirus Remover", "OK"))
+            ProgramRun.Answer("Antivirus Remover", "OK", "Return")
+            ProgramRun.Windows("Statistics", False)
+            Assert.False(run.Program.WaitForExit(2000))
+            Assert.True(File.Exists(run.FileIn("Antivirus Remover.exe")))
+            Assert.False(File.Exists(run.FileIn("Antivirus Remover_OLD.")))
         End Using
     End Sub
 
