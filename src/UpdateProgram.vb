@@ -33,6 +33,7 @@ Class UpdateProgram
             End If
         Catch ex As Exception
             MsgBox(ex.Message)
+            Application.Run(Form1)
         End Try
     End Sub
 

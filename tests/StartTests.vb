@@ -12,7 +12,7 @@ Public Class StartTests
     End Sub
 
     <Fact>
-    Public Sub UnreachableServerShowsTheError()
+    Public Sub UnreachableServerShowsTheErrorThenTheMainWindow()
         Using run As New ProgramRun(Nothing)
             Dim expected As String = Nothing
             Try
@@ -22,7 +22,8 @@ Public Class StartTests
             End Try
             Assert.Contains(expected, ProgramRun.MessageText("Antivirus Remover", "OK"))
             ProgramRun.Answer("Antivirus Remover", "OK", "Return")
-            Assert.True(run.Program.WaitForExit(10000))
+            ProgramRun.Windows("Statistics", False)
+            Assert.False(run.Program.WaitForExit(2000))
         End Using
     End Sub
 
