@@ -12,9 +12,10 @@ Class UpdateProgram
             Client.DownloadFile(URI, Path & "\AntivirusRemoverVersion.txt")
 
             Dim setup As New IO.StreamReader(Path & "\AntivirusRemoverVersion.txt")
-            Dim newnumber As Integer = CInt(setup.ReadToEnd().Replace(".", "").Substring(0, 3))
+            Dim newtext As String = setup.ReadToEnd()
             setup.Close()
-            If newnumber > CInt(Application.ProductVersion.Replace(".", "")) Then
+            Dim newnumber As Integer = CInt(newtext.Replace(".", "").Substring(0, 3))
+            If newnumber > CInt(Application.ProductVersion.Replace(".", "").Substring(0, 3)) Then
                 My.Computer.FileSystem.DeleteFile(Path & "\AntivirusRemoverVersion.txt")
 
                 If MsgBox("Antivirus Remover has a program update do you want to download?", MsgBoxStyle.YesNo, "Update") = MsgBoxResult.Yes Then
