@@ -20,8 +20,8 @@ Public Class ProgramUpdateProgress
             My.Computer.FileSystem.RenameFile(Path & "\Antivirus Remover.exe", _
                                       "Antivirus Remover_OLD.")
 
-            Dim Client11 As New System.Net.WebClient
-            Client11.DownloadFile(UpdateProgram.Downuri, Path & "\Antivirus Remover.exe")
+            Dim Client As New System.Net.WebClient
+            Client.DownloadFile(UpdateProgram.Downuri, Path & "\Antivirus Remover.exe")
 
         Catch ex As Exception
             If Not IO.File.Exists(Path & "\Antivirus Remover.exe") Then My.Computer.FileSystem.RenameFile(Path & "\Antivirus Remover_OLD.", "Antivirus Remover.exe")

@@ -11,9 +11,9 @@ Class UpdateProgram
             Dim Client As New System.Net.WebClient
             Client.DownloadFile(URI, Path & "\AntivirusRemoverVersion.txt")
 
-            Dim setup As New IO.StreamReader(Path & "\AntivirusRemoverVersion.txt")
-            Dim newtext As String = setup.ReadToEnd()
-            setup.Close()
+            Dim reader As New IO.StreamReader(Path & "\AntivirusRemoverVersion.txt")
+            Dim newtext As String = reader.ReadToEnd()
+            reader.Close()
             Dim newnumber As Integer = CInt(newtext.Replace(".", "").Substring(0, 3))
             If newnumber > CInt(Application.ProductVersion.Replace(".", "").Substring(0, 3)) Then
                 My.Computer.FileSystem.DeleteFile(Path & "\AntivirusRemoverVersion.txt")
